@@ -1,6 +1,5 @@
 ' Stand-in for the outside OPCWPFDashboard control library: plain WPF controls
 ' with only what MainWindow.xaml uses (the classes; it sets none of their members).
-Imports System.Windows.Controls
 
 Public Class OPCWPFButton
     Inherits Button
